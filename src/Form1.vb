@@ -12,14 +12,14 @@ Public Class Form1
         Dim S As Double
         Dim N As Double
 
-        ' Double.Parse throws on empty or non-numeric text, so clicking right after reset, which
-        ' blanks three inputs, fails here.
-        p = Double.Parse(Period.Text)
-        H = Double.Parse(Wheight.Text)
-        Permi = Double.Parse(PermiC.Text)
-        alfa = Double.Parse(Slope.Text)
-        S = Double.Parse(Index.Text)
-        N = Double.Parse(Number.Text)
+        ' An empty or non-numeric input, as right after reset, leaves KD blank.
+        Stable.Text = ""
+        If Not Double.TryParse(Period.Text, p) Then Exit Sub
+        If Not Double.TryParse(Wheight.Text, H) Then Exit Sub
+        If Not Double.TryParse(PermiC.Text, Permi) Then Exit Sub
+        If Not Double.TryParse(Slope.Text, alfa) Then Exit Sub
+        If Not Double.TryParse(Index.Text, S) Then Exit Sub
+        If Not Double.TryParse(Number.Text, N) Then Exit Sub
 
         Dim w As New Wave
 

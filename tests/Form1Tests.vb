@@ -17,6 +17,12 @@ Public Class Form1Tests
             SetBox(form, "Slope", "0.5")
             Press(form, "Button1")
             Assert.Equal("5.18", form.Controls("Stable").Text)
+            SetBox(form, "Wheight", "x")
+            Press(form, "Button1")
+            Assert.Equal("", form.Controls("Stable").Text)
+            Press(form, "Button2")
+            Press(form, "Button1")
+            Assert.Equal("", form.Controls("Stable").Text)
         End Using
     End Sub
 
