@@ -3,13 +3,11 @@ Public Class Wave
 
     Sub StabieCoeff(ByVal H As Double, ByVal T As Double, ByVal alfa As Double, ByVal S As Double, ByVal K As Double, ByVal N As Double)
         Dim KD1, KD2 As Double
-        Dim Pi As Double
         Dim SurfaceI As Double
-        Pi = Math.PI
 
         ' Slope over sqrt(H/L0), L0 = 9.81*T^2/(2*Pi); H=2, T=8, alfa=0.5 gives L0≈99.9,
         ' SurfaceI≈3.53.
-        SurfaceI = alfa / Math.Sqrt(2 * Pi * H / 9.81 / T / T)
+        SurfaceI = alfa / Math.Sqrt(2 * Math.PI * H / 9.81 / T / T)
 
         '日本公式
         KD1 = 238.3 * K ^ 0.54 * (S / Math.Sqrt(N)) ^ 0.6 * SurfaceI ^ -1.5 * alfa
