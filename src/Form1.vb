@@ -23,7 +23,7 @@ Public Class Form1
 
         Dim w As New Wave
 
-        w.StabieCoeff(H, p, alfa, S, Permi, N)
+        w.StableCoeff(H, p, alfa, S, Permi, N)
         Stable.Text = w.KD.ToString("f2")
     End Sub
 

@@ -1,7 +1,7 @@
 Public Class Wave
     Public KD As Double
 
-    Sub StabieCoeff(ByVal H As Double, ByVal T As Double, ByVal alfa As Double, ByVal S As Double, ByVal K As Double, ByVal N As Double)
+    Sub StableCoeff(ByVal H As Double, ByVal T As Double, ByVal alfa As Double, ByVal S As Double, ByVal K As Double, ByVal N As Double)
         Dim KD1, KD2 As Double
         Dim SurfaceI As Double
 

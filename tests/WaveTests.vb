@@ -7,7 +7,7 @@ Public Class WaveTests
     <InlineData(1, 16, 10.36)>
     Public Sub KDKeepsTheLargerFormula(H As Double, T As Double, expected As Double)
         Dim w As New Wave
-        w.StabieCoeff(H, T, 0.5, 2, 0.6, 100)
+        w.StableCoeff(H, T, 0.5, 2, 0.6, 100)
         Assert.Equal(expected, w.KD, 2)
     End Sub
 End Class
